@@ -1,0 +1,154 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Diagnostics
+Imports System.Security.Permissions
+Imports System.ServiceModel
+
+
+''' <summary>
+''' Message contract for the ListReportHistory reply. Because IsWrapped is true, the body
+''' members sit inside one element whose name and namespace must match the service's reply
+''' exactly, or WCF will not bind the message to this type.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="ListReportHistoryResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true)>  _
+Public Class ListReportHistoryResponse
+    
+    ''' <summary>
+    ''' This value is read from the SOAP header, not the body. The header element must use this
+    ''' namespace to be found.
+    ''' </summary>
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
+    Public ServerInfoHeader As ServerInfoHeader
+    
+    ''' <summary>
+    ''' Order 0 fixes this member's position inside the wrapper. If the element is absent from
+    ''' the reply, the field stays Nothing rather than becoming an empty array.
+    ''' </summary>
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", Order:=0)>  _
+    Public ReportHistory() As ReportHistorySnapshot
+    
+    ''' <summary>
+    ''' Parameterless constructor used when WCF builds the message and fills the public fields.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader, ByVal ReportHistory() As ReportHistorySnapshot)
+        MyBase.New
+        Me.ServerInfoHeader = ServerInfoHeader
+        ' Stores the caller's array reference without copying, so later edits to that array
+        ' show through this message.
+        Me.ReportHistory = ReportHistory
+    End Sub
+End Class
+
+''' <summary>
+''' This reply has no body members, so the wrapper element is empty and only the header carries
+''' data.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="DeleteReportHistorySnapshotResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true)>  _
+Public Class DeleteReportHistorySnapshotResponse
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
+    Public ServerInfoHeader As ServerInfoHeader
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader)
+        MyBase.New
+        Me.ServerInfoHeader = ServerInfoHeader
+    End Sub
+End Class
+
+''' <summary>
+''' Same shape as ListReportHistoryResponse: one header plus an array of catalog items in the
+''' body.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="FindItemsResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true)>  _
+Public Class FindItemsResponse
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
+    Public ServerInfoHeader As ServerInfoHeader
+    
+    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", Order:=0)>  _
+    Public Items() As CatalogItem
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader, ByVal Items() As CatalogItem)
+        MyBase.New
+        Me.ServerInfoHeader = ServerInfoHeader
+        Me.Items = Items
+    End Sub
+End Class
+
+''' <summary>
+''' Delete, set-properties and pause replies share this header-only shape. Only the wrapper name
+''' tells them apart.
+''' </summary>
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="DeleteScheduleResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true)>  _
+Public Class DeleteScheduleResponse
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
+    Public ServerInfoHeader As ServerInfoHeader
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader)
+        MyBase.New
+        Me.ServerInfoHeader = ServerInfoHeader
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="SetSchedulePropertiesResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true)>  _
+Public Class SetSchedulePropertiesResponse
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
+    Public ServerInfoHeader As ServerInfoHeader
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader)
+        MyBase.New
+        Me.ServerInfoHeader = ServerInfoHeader
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="PauseScheduleResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true)>  _
+Public Class PauseScheduleResponse
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
+    Public ServerInfoHeader As ServerInfoHeader
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader)
+        MyBase.New
+        Me.ServerInfoHeader = ServerInfoHeader
+    End Sub
+End Class
