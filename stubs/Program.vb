@@ -24,6 +24,7 @@ Module Program
     Sub Main(ByVal args() As String)
         Dim prefix As String = If(args.Length > 0, args(0), "http://*:80/")
         Services("/geoipservice.asmx") = AddressOf GeoIPStandIn.Handle
+        Services("/WaehrungsrechnerKlasse.asmx") = AddressOf CurrencyStandIn.Handle
         Services("/ReportServer/ReportService2005.asmx") = AddressOf ReportServiceStandIn.Handle
         Dim listener As New HttpListener()
         listener.Prefixes.Add(prefix)
