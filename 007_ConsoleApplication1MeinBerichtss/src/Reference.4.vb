@@ -143,36 +143,6 @@ Public Class SetSchedulePropertiesResponse
 End Class
 
 ''' <summary>
-''' Reply listing scheduled reports. The layout matches FindItemsResponse, but the body element
-''' is named Reports.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="ListScheduledReportsResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingser"& _ 
-    "vices", IsWrapped:=true)>  _
-Public Class ListScheduledReportsResponse
-    
-    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
-    Public ServerInfoHeader As ServerInfoHeader
-    
-    ''' <summary>
-    ''' If no Reports element is present, this stays Nothing rather than an empty array.
-    ''' </summary>
-    <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", Order:=0)>  _
-    Public Reports() As CatalogItem
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader, ByVal Reports() As CatalogItem)
-        MyBase.New
-        Me.ServerInfoHeader = ServerInfoHeader
-        Me.Reports = Reports
-    End Sub
-End Class
-
-''' <summary>
 ''' Reply to pausing a schedule; header only.
 ''' </summary>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
@@ -180,28 +150,6 @@ End Class
  System.ServiceModel.MessageContractAttribute(WrapperName:="PauseScheduleResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingser"& _ 
     "vices", IsWrapped:=true)>  _
 Public Class PauseScheduleResponse
-    
-    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
-    Public ServerInfoHeader As ServerInfoHeader
-    
-    Public Sub New()
-        MyBase.New
-    End Sub
-    
-    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader)
-        MyBase.New
-        Me.ServerInfoHeader = ServerInfoHeader
-    End Sub
-End Class
-
-''' <summary>
-''' Reply to resuming a schedule; header only.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ServiceModel.MessageContractAttribute(WrapperName:="ResumeScheduleResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingser"& _ 
-    "vices", IsWrapped:=true)>  _
-Public Class ResumeScheduleResponse
     
     <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
     Public ServerInfoHeader As ServerInfoHeader

@@ -29,58 +29,6 @@ Partial Public Class CreateRoleResponse
 	End Sub
 End Class
 
-<System.ServiceModel.MessageContractAttribute(WrapperName:="FireEventResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
-Partial Public Class FireEventResponse
-	
-	''' <summary>
-	''' Header and wrapper namespaces must equal the service's schema namespace exactly. A
-	''' header element with a different namespace is not matched to this field.
-	''' </summary>
-	<System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
-	Public ServerInfoHeader As MeinBerichtsserver.ServerInfoHeader
-	
-	Public Sub New()
-		MyBase.New
-	End Sub
-	
-	Public Sub New(ByVal ServerInfoHeader As MeinBerichtsserver.ServerInfoHeader)
-		MyBase.New
-		Me.ServerInfoHeader = ServerInfoHeader
-	End Sub
-End Class
-
-<System.ServiceModel.MessageContractAttribute(WrapperName:="ListSubscriptionsUsingDataSourceResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
-Partial Public Class ListSubscriptionsUsingDataSourceResponse
-	
-	<System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
-	Public ServerInfoHeader As MeinBerichtsserver.ServerInfoHeader
-	
-	''' <summary>
-	''' SubscriptionItems is the only body member, so Order 0 makes it the first and only child
-	''' of the wrapper.
-	''' </summary>
-	<System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", Order:=0)>  _
-	Public SubscriptionItems() As MeinBerichtsserver.Subscription
-	
-	Public Sub New()
-		MyBase.New
-	End Sub
-	
-	''' <summary>
-	''' The array is stored by reference, not copied, so later edits to the caller's array show
-	''' up here.
-	''' </summary>
-	Public Sub New(ByVal ServerInfoHeader As MeinBerichtsserver.ServerInfoHeader, ByVal SubscriptionItems() As MeinBerichtsserver.Subscription)
-		MyBase.New
-		Me.ServerInfoHeader = ServerInfoHeader
-		Me.SubscriptionItems = SubscriptionItems
-	End Sub
-End Class
-
 <System.ServiceModel.MessageContractAttribute(WrapperName:="ListTasksResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
@@ -161,34 +109,6 @@ Partial Public Class SetSystemPoliciesResponse
 	Public Sub New(ByVal ServerInfoHeader As MeinBerichtsserver.ServerInfoHeader)
 		MyBase.New
 		Me.ServerInfoHeader = ServerInfoHeader
-	End Sub
-End Class
-
-<System.ServiceModel.MessageContractAttribute(WrapperName:="GetSystemPoliciesResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
-Partial Public Class GetSystemPoliciesResponse
-	
-	<System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
-	Public ServerInfoHeader As MeinBerichtsserver.ServerInfoHeader
-	
-	''' <summary>
-	''' Policies is the only body member, so Order 0 makes it the first child of the wrapper.
-	''' </summary>
-	<System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", Order:=0)>  _
-	Public Policies() As MeinBerichtsserver.Policy
-	
-	Public Sub New()
-		MyBase.New
-	End Sub
-	
-	''' <summary>
-	''' Policies is kept by reference, so the caller and this message share one array.
-	''' </summary>
-	Public Sub New(ByVal ServerInfoHeader As MeinBerichtsserver.ServerInfoHeader, ByVal Policies() As MeinBerichtsserver.Policy)
-		MyBase.New
-		Me.ServerInfoHeader = ServerInfoHeader
-		Me.Policies = Policies
 	End Sub
 End Class
 

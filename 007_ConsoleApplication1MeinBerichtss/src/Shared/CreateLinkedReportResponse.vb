@@ -1,0 +1,20 @@
+Option Strict Off
+Option Explicit On
+
+<System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ServiceModel.MessageContractAttribute(WrapperName:="CreateLinkedReportResponse", WrapperNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", IsWrapped:=true),  _
+ System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0")>  _
+Public Class CreateLinkedReportResponse
+    
+    <System.ServiceModel.MessageHeaderAttribute(Namespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices")>  _
+    Public ServerInfoHeader As ServerInfoHeader
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Sub New(ByVal ServerInfoHeader As ServerInfoHeader)
+        MyBase.New
+        Me.ServerInfoHeader = ServerInfoHeader
+    End Sub
+End Class
