@@ -1,0 +1,71 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+Public Class BerichtTests
+    Implements IClassFixture(Of StandInFixture)
+
+    Private Const Rdl As String = "<?xml version=""1.0"" encoding=""utf-8""?><Report xmlns=""http://schemas.microsoft.com/sqlserver/reporting/2005/01/reportdefinition""><Width>16cm</Width></Report>"
+
+    ' Sets the form's text boxes, clicks the button and gives back the texts of the message boxes
+    ' it shows, closing each one.
+    Private Shared Function Klicke(ByVal knopf As String, ByVal texte As Dictionary(Of String, String)) As List(Of String)
+        Dim meldungen As New List(Of String)
+        Using form As New BerichtErstellenUndWeitergeben.frmBenutzeroberflaeche()
+            form.Show()
+            For Each feld As KeyValuePair(Of String, String) In texte
+                form.Controls(feld.Key).Text = feld.Value
+            Next
+            Dim timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each offen As Form In Application.OpenForms
+                                           Dim text As Reflection.FieldInfo = offen.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                           If text IsNot Nothing Then
+                                               meldungen.Add(CStr(text.GetValue(offen)))
+                                               offen.Close()
+                                               Exit For
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            CType(form.Controls(knopf), Button).PerformClick()
+            timer.Dispose()
+        End Using
+        Return meldungen
+    End Function
+
+    ' The report as the report-server stand-in holds it, read back with GetReportDefinition.
+    Private Shared Function Gespeichert(ByVal pfad As String) As String
+        Dim antwort As New Xml.XmlDocument()
+        Using client As New Net.WebClient()
+            client.Headers("Content-Type") = "text/xml; charset=utf-8"
+            antwort.LoadXml(client.UploadString("http://localhost:80/ReportServer/ReportService2005.asmx",
+                "<Envelope xmlns=""http://schemas.xmlsoap.org/soap/envelope/""><Body><GetReportDefinition xmlns=""http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices""><Report>" &
+                pfad & "</Report></GetReportDefinition></Body></Envelope>"))
+        End Using
+        Return Text.Encoding.UTF8.GetString(Convert.FromBase64String(antwort.DocumentElement.InnerText))
+    End Function
+
+    ' J3: "Bericht weitergeben" publishes the RDL file under the name into the folder.
+    <Fact>
+    Public Sub BerichtWeitergeben()
+        Dim datei As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(datei, Rdl)
+        Dim meldungen As List(Of String) = Klicke("btnWeitergeben", New Dictionary(Of String, String) From {
+            {"tbxRdlSpeicherort", datei}, {"tbxServerSpeicherort", "/"}, {"tbxBerichtname", "Weitergegeben"}})
+        Assert.Equal({"Bericht wurde erfolgreich weitergegeben."}, meldungen)
+        Assert.Equal(Rdl, Gespeichert("/Weitergegeben"))
+    End Sub
+
+    ' Into a missing folder the message box shows the server's error detail.
+    <Fact>
+    Public Sub FehlenderOrdnerZeigtFehlerdetail()
+        Dim datei As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(datei, Rdl)
+        Dim meldungen As List(Of String) = Klicke("btnWeitergeben", New Dictionary(Of String, String) From {
+            {"tbxRdlSpeicherort", datei}, {"tbxServerSpeicherort", "/Fehlt"}, {"tbxBerichtname", "Weitergegeben"}})
+        Assert.Single(meldungen)
+        Assert.StartsWith("Bericht konnte nicht weitergegeben werden: ", meldungen(0))
+        Assert.Contains("rsItemNotFound", meldungen(0))
+    End Sub
+
+End Class
