@@ -26,6 +26,7 @@ Module Program
         Services("/geoipservice.asmx") = AddressOf GeoIPStandIn.Handle
         Services("/WaehrungsrechnerKlasse.asmx") = AddressOf CurrencyStandIn.Handle
         Services("/ReportServer/ReportService2005.asmx") = AddressOf ReportServiceStandIn.Handle
+        Services("/ReportServer/ReportExecution2005.asmx") = AddressOf ReportExecutionStandIn.Handle
         Dim listener As New HttpListener()
         listener.Prefixes.Add(prefix)
         listener.Start()
