@@ -27,6 +27,7 @@ Module Program
         Services("/WaehrungsrechnerKlasse.asmx") = AddressOf CurrencyStandIn.Handle
         Services("/ReportServer/ReportService2005.asmx") = AddressOf ReportServiceStandIn.Handle
         Services("/ReportServer/ReportExecution2005.asmx") = AddressOf ReportExecutionStandIn.Handle
+        SqlServerStandIn.Start()
         Dim listener As New HttpListener()
         listener.Prefixes.Add(prefix)
         listener.Start()
