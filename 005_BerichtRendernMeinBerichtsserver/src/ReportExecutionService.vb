@@ -921,7 +921,7 @@ Public Class ReportExecutionService
     
     '''<remarks/>
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices/ListRenderingExtensions", RequestNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", ResponseNamespace:="http://schemas.microsoft.com/sqlserver/2005/06/30/reporting/reportingservices", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-    Public Function ListRenderingExtensions() As <System.Xml.Serialization.XmlElementAttribute("Extensions")> Extension()
+    Public Function ListRenderingExtensions() As <System.Xml.Serialization.XmlArrayAttribute("Extensions")> Extension()
         Dim results() As Object = Me.Invoke("ListRenderingExtensions", New Object(-1) {})
         Return CType(results(0),Extension())
     End Function
