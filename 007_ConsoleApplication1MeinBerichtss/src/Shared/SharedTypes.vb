@@ -1958,7 +1958,6 @@ Partial Public Class CatalogItem
     
     Private typeField As ItemTypeEnum
     
-    <System.Xml.Serialization.XmlElementAttribute(Order:=0)>  _
     Public Property Name() As String
         Get
             Return Me.nameField
@@ -1968,7 +1967,6 @@ Partial Public Class CatalogItem
         End Set
     End Property
     
-    <System.Xml.Serialization.XmlElementAttribute(Order:=1)>  _
     Public Property Path() As String
         Get
             Return Me.pathField
@@ -1978,7 +1976,6 @@ Partial Public Class CatalogItem
         End Set
     End Property
     
-    <System.Xml.Serialization.XmlElementAttribute(Order:=2)>  _
     Public Property Type() As ItemTypeEnum
         Get
             Return Me.typeField
