@@ -6,10 +6,17 @@ Public Class BerichtTests
 
     Private Const Rdl As String = "<?xml version=""1.0"" encoding=""utf-8""?><Report xmlns=""http://schemas.microsoft.com/sqlserver/reporting/2005/01/reportdefinition""><Width>16cm</Width></Report>"
 
+    Private Const Verbindung As String = "Data Source=localhost;Initial Catalog=AdventureWorks;User ID=sa;Password=stand-in"
+
     ' Sets the form's text boxes, clicks the button and gives back the texts of the message boxes
     ' it shows, closing each one.
     Private Shared Function Klicke(ByVal knopf As String, ByVal texte As Dictionary(Of String, String)) As List(Of String)
         Dim meldungen As New List(Of String)
+        Klicke(knopf, texte, meldungen)
+        Return meldungen
+    End Function
+
+    Private Shared Sub Klicke(ByVal knopf As String, ByVal texte As Dictionary(Of String, String), ByVal meldungen As List(Of String))
         Using form As New BerichtErstellenUndWeitergeben.frmBenutzeroberflaeche()
             form.Show()
             For Each feld As KeyValuePair(Of String, String) In texte
@@ -27,11 +34,13 @@ Public Class BerichtTests
                                        Next
                                    End Sub
             timer.Start()
-            CType(form.Controls(knopf), Button).PerformClick()
-            timer.Dispose()
+            Try
+                CType(form.Controls(knopf), Button).PerformClick()
+            Finally
+                timer.Dispose()
+            End Try
         End Using
-        Return meldungen
-    End Function
+    End Sub
 
     ' The report as the report-server stand-in holds it, read back with GetReportDefinition.
     Private Shared Function Gespeichert(ByVal pfad As String) As String
@@ -66,6 +75,36 @@ Public Class BerichtTests
         Assert.Single(meldungen)
         Assert.StartsWith("Bericht konnte nicht weitergegeben werden: ", meldungen(0))
         Assert.Contains("rsItemNotFound", meldungen(0))
+    End Sub
+
+    ' J2: "RDL erstellen" runs the query and writes a report definition of its columns, but rowguid.
+    <Fact>
+    Public Sub RdlErstellen()
+        Dim datei As String = IO.Path.GetTempFileName()
+        Dim meldungen As List(Of String) = Klicke("btnRdlErstellen", New Dictionary(Of String, String) From {
+            {"tbxSqlVerbindung", Verbindung}, {"tbxSqlAnweisung", "SELECT * FROM Person.Contact"}, {"tbxRdlSpeicherort", datei}})
+        Assert.Equal({"Datei " & datei & " geschrieben."}, meldungen)
+        Dim rdl As New Xml.XmlDocument()
+        rdl.Load(datei)
+        Dim ns As New Xml.XmlNamespaceManager(rdl.NameTable)
+        ns.AddNamespace("r", "http://schemas.microsoft.com/sqlserver/reporting/2005/01/reportdefinition")
+        Dim spalten() As String = {"ContactID", "Title", "FirstName", "LastName", "EmailAddress", "Phone", "ModifiedDate"}
+        Dim werte As Func(Of String, IEnumerable(Of String)) = Function(pfad) rdl.SelectNodes(pfad, ns).Cast(Of Xml.XmlNode)().Select(Function(knoten) knoten.InnerText)
+        Assert.Equal(spalten, werte("//r:Header//r:Value"))
+        Assert.Equal(spalten.Select(Function(spalte) "=Fields!" & spalte & ".Value"), werte("//r:Details//r:Value"))
+        Assert.Equal(spalten, werte("//r:Field/r:DataField"))
+        Assert.Equal(spalten.Length, rdl.SelectNodes("//r:TableColumn", ns).Count)
+        Assert.Equal(Verbindung, werte("//r:ConnectString").Single())
+        Assert.Equal("SELECT * FROM Person.Contact", werte("//r:CommandText").Single())
+    End Sub
+
+    ' A failing query shows the SqlException's message.
+    <Fact>
+    Public Sub FehlerhafteAbfrageZeigtMeldung()
+        Dim meldungen As New List(Of String)
+        Record.Exception(Sub() Klicke("btnRdlErstellen", New Dictionary(Of String, String) From {
+            {"tbxSqlVerbindung", Verbindung}, {"tbxSqlAnweisung", "SELECT * FROM Person.Kontakt"}, {"tbxRdlSpeicherort", IO.Path.GetTempFileName()}}, meldungen))
+        Assert.Contains("no such table: Person.Kontakt", meldungen(0))
     End Sub
 
 End Class
