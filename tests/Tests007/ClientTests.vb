@@ -53,9 +53,7 @@ Public Class ClientTests
     ' ExceptionDetail unless the operation names a detail type, so the test names XmlElement.
     <Fact>
     Public Sub ServerFaultArrivesAsFaultException()
-        For Each operation As Description.OperationDescription In client.Endpoint.Contract.Operations
-            operation.Faults.Add(New Description.FaultDescription("*") With {.DetailType = GetType(Xml.XmlElement)})
-        Next
+        client.Endpoint.Contract.Operations.Find("CreateReport").Faults.Add(New Description.FaultDescription("*") With {.DetailType = GetType(Xml.XmlElement)})
         Dim warnings() As Warning = Nothing
         Dim fault As FaultException(Of Xml.XmlElement) = Assert.Throws(Of FaultException(Of Xml.XmlElement))(
             Sub() client.CreateReport(Nothing, "Bericht", "/Fehlt", False, Text.Encoding.UTF8.GetBytes("<Report/>"), Nothing, warnings))
