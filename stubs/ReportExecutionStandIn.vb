@@ -26,12 +26,9 @@ Module ReportExecutionStandIn
                 Case "LoadReport", "LoadReportDefinition"
                     Dim execution As New Execution()
                     If op = "LoadReport" Then
-                        Dim item As ReportServiceStandIn.CatalogItem = Nothing
-                        Dim path As String = Arg(operation, "Report")
+                        Dim item As ReportServiceStandIn.CatalogItem
                         SyncLock ReportServiceStandIn.Catalog
-                            If path Is Nothing OrElse Not ReportServiceStandIn.Catalog.TryGetValue(path, item) OrElse item.Type <> "Report" Then
-                                Throw New SoapFault("rsItemNotFound", "The item '" & path & "' cannot be found.")
-                            End If
+                            item = ReportServiceStandIn.Find(Arg(operation, "Report"), "Report")
                         End SyncLock
                         execution.Path = item.Path
                         execution.Definition = item.Definition

@@ -70,7 +70,7 @@ Module ReportServiceStandIn
     End Function
 
     ' The item at that path, of that type if one is named; a fault where there is none.
-    Private Function Find(ByVal path As String, Optional ByVal type As String = Nothing) As CatalogItem
+    Public Function Find(ByVal path As String, Optional ByVal type As String = Nothing) As CatalogItem
         Dim item As CatalogItem = Nothing
         If path Is Nothing OrElse Not Catalog.TryGetValue(path, item) OrElse (type IsNot Nothing AndAlso item.Type <> type) Then
             Throw New SoapFault("rsItemNotFound", "The item '" & path & "' cannot be found.")
