@@ -36,4 +36,12 @@ Public Class CheckIPTests
         Assert.Equal({"localhost", "", ""}, CheckIP("127.0.0.1"))
     End Sub
 
+    ' A mistyped name that does not resolve shows the reason as host name, and no country.
+    <Fact>
+    Public Sub UnresolvableNameShowsTheReason()
+        Dim labels As String() = CheckIP("kein-rechner.invalid")
+        Assert.Contains("kein-rechner.invalid", labels(0))
+        Assert.Equal({"", ""}, labels.Skip(1))
+    End Sub
+
 End Class
