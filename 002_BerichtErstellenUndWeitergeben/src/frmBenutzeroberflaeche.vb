@@ -25,6 +25,11 @@ Public Class frmBenutzeroberflaeche
 
         ' Die Abfrage wird durchgeführt, so dass das Dataset gefüllt wird 
         getData()
+        ' Ohne Ergebnis der Abfrage (die Meldung wurde gezeigt) wird keine Datei geschrieben
+        If Me._ds.Tables.Count = 0 Then
+            Cursor.Current = Cursors.Default
+            Return
+        End If
 
         ' Der Berichtsdefinitions-Körper einschließlich DataSource und Connectstring
         Me._sRdl = "<?xml version=""1.0"" encoding=""utf-8""?>" &
@@ -35,7 +40,7 @@ Public Class frmBenutzeroberflaeche
                 "<DataSource Name=""" & Me._sDataSourceName & """>" &
                 "<ConnectionProperties>" &
                     "<DataProvider>SQL</DataProvider>" &
-                    "<ConnectString>" & Me.tbxSqlVerbindung.Text & "</ConnectString>" &
+                    "<ConnectString>" & System.Security.SecurityElement.Escape(Me.tbxSqlVerbindung.Text) & "</ConnectString>" &
                     "<IntegratedSecurity>true</IntegratedSecurity>" &
                 "</ConnectionProperties>" &
             "</DataSource>" &
@@ -118,7 +123,7 @@ Public Class frmBenutzeroberflaeche
         Me._sRdl &= "</Fields>"
 
         Me._sRdl &= "<Query><DataSourceName>" & Me._sDataSourceName &
-                "</DataSourceName><CommandText>" & Me.tbxSqlAnweisung.Text &
+                "</DataSourceName><CommandText>" & System.Security.SecurityElement.Escape(Me.tbxSqlAnweisung.Text) &
             "</CommandText></Query></DataSet></DataSets>" &
         "<rd:SnapToGrid>true</rd:SnapToGrid></Report>"
 
@@ -132,6 +137,8 @@ Public Class frmBenutzeroberflaeche
 
         Dim oCmd As New SqlClient.SqlCommand
         Dim oSqlCnxn As New SqlClient.SqlConnection
+        ' Die Tabellen einer früheren Abfrage werden verworfen
+        Me._ds.Reset()
 
         Try
             ' Connection erzeugen und öffnen 
@@ -144,16 +151,22 @@ Public Class frmBenutzeroberflaeche
 
         Catch oSqlExecption As SqlClient.SqlException
             MessageBox.Show(oSqlExecption.Message)
+        Catch oException As Exception
+            MessageBox.Show(oException.Message)
         End Try
     End Sub
 
     'Schreiben der Dateiinhalte
     Private Sub writeFile()
-        Dim oStreamWriter As New StreamWriter(Me.tbxRdlSpeicherort.Text)
-        oStreamWriter.Write(Me._sRdl)
-        oStreamWriter.Close()
+        Try
+            Dim oStreamWriter As New StreamWriter(Me.tbxRdlSpeicherort.Text)
+            oStreamWriter.Write(Me._sRdl)
+            oStreamWriter.Close()
 
-        MessageBox.Show("Datei " & Me.tbxRdlSpeicherort.Text & " geschrieben.")
+            MessageBox.Show("Datei " & Me.tbxRdlSpeicherort.Text & " geschrieben.")
+        Catch oException As Exception
+            MessageBox.Show("Datei " & Me.tbxRdlSpeicherort.Text & " konnte nicht geschrieben werden: " & oException.Message)
+        End Try
     End Sub
 
     Private Sub btnWeitergeben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeitergeben.Click
@@ -178,7 +191,9 @@ Public Class frmBenutzeroberflaeche
             stream.Read(definition, 0, CInt(stream.Length))
             stream.Close()
         Catch e1 As IOException
-            Console.WriteLine(e1.Message)
+            MessageBox.Show("Bericht konnte nicht weitergegeben werden: " & e1.Message)
+            Cursor.Current = Cursors.Default
+            Return
         End Try
 
         Try

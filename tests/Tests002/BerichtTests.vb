@@ -8,20 +8,12 @@ Public Class BerichtTests
 
     Private Const Verbindung As String = "Data Source=localhost;Initial Catalog=AdventureWorks;User ID=sa;Password=stand-in"
 
-    ' Sets the form's text boxes, clicks the button and gives back the texts of the message boxes
-    ' it shows, closing each one.
-    Private Shared Function Klicke(ByVal knopf As String, ByVal texte As Dictionary(Of String, String)) As List(Of String)
+    ' On one form, sets the text boxes of each step and clicks the button, and gives back the texts
+    ' of the message boxes it shows, closing each one.
+    Private Shared Function Klicke(ByVal knopf As String, ByVal ParamArray schritte() As Dictionary(Of String, String)) As List(Of String)
         Dim meldungen As New List(Of String)
-        Klicke(knopf, texte, meldungen)
-        Return meldungen
-    End Function
-
-    Private Shared Sub Klicke(ByVal knopf As String, ByVal texte As Dictionary(Of String, String), ByVal meldungen As List(Of String))
         Using form As New BerichtErstellenUndWeitergeben.frmBenutzeroberflaeche()
             form.Show()
-            For Each feld As KeyValuePair(Of String, String) In texte
-                form.Controls(feld.Key).Text = feld.Value
-            Next
             Dim timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
                                        For Each offen As Form In Application.OpenForms
@@ -35,12 +27,18 @@ Public Class BerichtTests
                                    End Sub
             timer.Start()
             Try
-                CType(form.Controls(knopf), Button).PerformClick()
+                For Each texte As Dictionary(Of String, String) In schritte
+                    For Each feld As KeyValuePair(Of String, String) In texte
+                        form.Controls(feld.Key).Text = feld.Value
+                    Next
+                    CType(form.Controls(knopf), Button).PerformClick()
+                Next
             Finally
                 timer.Dispose()
             End Try
         End Using
-    End Sub
+        Return meldungen
+    End Function
 
     ' The report as the report-server stand-in holds it, read back with GetReportDefinition.
     Private Shared Function Gespeichert(ByVal pfad As String) As String
@@ -52,6 +50,15 @@ Public Class BerichtTests
                 pfad & "</Report></GetReportDefinition></Body></Envelope>"))
         End Using
         Return Text.Encoding.UTF8.GetString(Convert.FromBase64String(antwort.DocumentElement.InnerText))
+    End Function
+
+    ' The texts of the nodes at the path (prefix r: the report definition's namespace) in the RDL file.
+    Private Shared Function Werte(ByVal datei As String, ByVal pfad As String) As IEnumerable(Of String)
+        Dim rdl As New Xml.XmlDocument()
+        rdl.Load(datei)
+        Dim ns As New Xml.XmlNamespaceManager(rdl.NameTable)
+        ns.AddNamespace("r", "http://schemas.microsoft.com/sqlserver/reporting/2005/01/reportdefinition")
+        Return rdl.SelectNodes(pfad, ns).Cast(Of Xml.XmlNode)().Select(Function(knoten) knoten.InnerText).ToList()
     End Function
 
     ' J3: "Bericht weitergeben" publishes the RDL file under the name into the folder.
@@ -84,27 +91,41 @@ Public Class BerichtTests
         Dim meldungen As List(Of String) = Klicke("btnRdlErstellen", New Dictionary(Of String, String) From {
             {"tbxSqlVerbindung", Verbindung}, {"tbxSqlAnweisung", "SELECT * FROM Person.Contact"}, {"tbxRdlSpeicherort", datei}})
         Assert.Equal({"Datei " & datei & " geschrieben."}, meldungen)
-        Dim rdl As New Xml.XmlDocument()
-        rdl.Load(datei)
-        Dim ns As New Xml.XmlNamespaceManager(rdl.NameTable)
-        ns.AddNamespace("r", "http://schemas.microsoft.com/sqlserver/reporting/2005/01/reportdefinition")
         Dim spalten() As String = {"ContactID", "Title", "FirstName", "LastName", "EmailAddress", "Phone", "ModifiedDate"}
-        Dim werte As Func(Of String, IEnumerable(Of String)) = Function(pfad) rdl.SelectNodes(pfad, ns).Cast(Of Xml.XmlNode)().Select(Function(knoten) knoten.InnerText)
-        Assert.Equal(spalten, werte("//r:Header//r:Value"))
-        Assert.Equal(spalten.Select(Function(spalte) "=Fields!" & spalte & ".Value"), werte("//r:Details//r:Value"))
-        Assert.Equal(spalten, werte("//r:Field/r:DataField"))
-        Assert.Equal(spalten.Length, rdl.SelectNodes("//r:TableColumn", ns).Count)
-        Assert.Equal(Verbindung, werte("//r:ConnectString").Single())
-        Assert.Equal("SELECT * FROM Person.Contact", werte("//r:CommandText").Single())
+        Assert.Equal(spalten, Werte(datei, "//r:Header//r:Value"))
+        Assert.Equal(spalten.Select(Function(spalte) "=Fields!" & spalte & ".Value"), Werte(datei, "//r:Details//r:Value"))
+        Assert.Equal(spalten, Werte(datei, "//r:Field/r:DataField"))
+        Assert.Equal(spalten.Length, Werte(datei, "//r:TableColumn").Count())
+        Assert.Equal(Verbindung, Werte(datei, "//r:ConnectString").Single())
+        Assert.Equal("SELECT * FROM Person.Contact", Werte(datei, "//r:CommandText").Single())
     End Sub
 
-    ' A failing query shows the SqlException's message.
+    ' A failing query, a mistyped connection string and a file that cannot be written each show
+    ' their message, and the form goes on.
     <Fact>
-    Public Sub FehlerhafteAbfrageZeigtMeldung()
-        Dim meldungen As New List(Of String)
-        Record.Exception(Sub() Klicke("btnRdlErstellen", New Dictionary(Of String, String) From {
-            {"tbxSqlVerbindung", Verbindung}, {"tbxSqlAnweisung", "SELECT * FROM Person.Kontakt"}, {"tbxRdlSpeicherort", IO.Path.GetTempFileName()}}, meldungen))
+    Public Sub FehlerZeigenMeldungen()
+        Dim ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
+        Dim meldungen As List(Of String) = Klicke("btnRdlErstellen", New Dictionary(Of String, String) From {
+            {"tbxSqlVerbindung", Verbindung}, {"tbxSqlAnweisung", "SELECT * FROM Person.Kontakt"}, {"tbxRdlSpeicherort", IO.Path.Combine(ordner, "Kontakt.rdl")}},
+            New Dictionary(Of String, String) From {{"tbxSqlVerbindung", "Data Sorce=localhost"}, {"tbxSqlAnweisung", "SELECT * FROM Person.Contact"}},
+            New Dictionary(Of String, String) From {{"tbxSqlVerbindung", Verbindung}})
+        Assert.Equal(3, meldungen.Count)
         Assert.Contains("no such table: Person.Kontakt", meldungen(0))
+        Assert.Contains("data sorce", meldungen(1))
+        Assert.StartsWith("Datei " & IO.Path.Combine(ordner, "Kontakt.rdl") & " konnte nicht geschrieben werden: ", meldungen(2))
+    End Sub
+
+    ' A second query on the same form gives a definition of its own columns only, and a query
+    ' with "<" stays well-formed XML.
+    <Fact>
+    Public Sub ZweiteAbfrageErsetztDieErste()
+        Dim datei As String = IO.Path.GetTempFileName()
+        Dim abfrage As String = "SELECT FirstName, LastName FROM Person.Contact WHERE ContactID < 3"
+        Klicke("btnRdlErstellen", New Dictionary(Of String, String) From {
+            {"tbxSqlVerbindung", Verbindung}, {"tbxSqlAnweisung", "SELECT * FROM Person.Contact"}, {"tbxRdlSpeicherort", datei}},
+            New Dictionary(Of String, String) From {{"tbxSqlAnweisung", abfrage}})
+        Assert.Equal({"FirstName", "LastName"}, Werte(datei, "//r:Header//r:Value"))
+        Assert.Equal(abfrage, Werte(datei, "//r:CommandText").Single())
     End Sub
 
 End Class
