@@ -149,8 +149,8 @@ Public Class frmBenutzeroberflaeche
             ' Fill opens the closed connection itself and closes it again afterwards.
             _sqlDataAdapter.Fill(Me._ds)
 
-        Catch oSqlExecption As SqlClient.SqlException
-            MessageBox.Show(oSqlExecption.Message)
+        Catch oSqlException As SqlClient.SqlException
+            MessageBox.Show(oSqlException.Message)
         Catch oException As Exception
             MessageBox.Show(oException.Message)
         End Try
@@ -204,7 +204,7 @@ Public Class frmBenutzeroberflaeche
         Catch e2 As SoapException
             ' SoapException.Detail carries the server's error XML, which shows more than Message
             ' does.
-            MessageBox.Show("Bericht konnte nicht weitergegeben werden: " & e2.Detail.InnerXml.ToString())
+            MessageBox.Show("Bericht konnte nicht weitergegeben werden: " & e2.Detail.InnerXml)
             Cursor.Current = Cursors.Default
         Catch e3 As Exception
             MessageBox.Show(e3.Message)
