@@ -64,7 +64,7 @@ Public Class WaehrungsrechnerKlasse
     Public Function konvertiereWaehrung(ByVal euro As Double) As Object
         ' Element 0 holds the service's return value.
         Dim results() As Object = Me.Invoke("konvertiereWaehrung", New Object() {euro})
-        Return CType(results(0),Object)
+        Return results(0)
     End Function
     
     Public Overloads Sub konvertiereWaehrungAsync(ByVal euro As Double)
@@ -124,7 +124,7 @@ Public Class konvertiereWaehrungCompletedEventArgs
             ' This throws if the call failed or was cancelled, so results are only read on
             ' success.
             Me.RaiseExceptionIfNecessary
-            Return CType(Me.results(0),Object)
+            Return Me.results(0)
         End Get
     End Property
 End Class
