@@ -88,18 +88,14 @@ Public Class ReportingService2005SoapClient
         ' The request has no fields but is still sent. The same holds for ListJobs,
         ' ListSchedules, ListEvents, GetSystemPolicies and GetSystemPermissions.
         Dim inValue As ListSecureMethodsRequest = New ListSecureMethodsRequest
-        Dim retVal As ServerInfoHeader
         ' The cast to the interface is widening and can't fail, because this class implements
         ' the contract. It makes the call bind to the contract member whatever its name in
         ' this class. Without it, the call would have to name the prefixed method directly.
-        ' retVal is declared before the call but only set after it, so nothing partial is ever
-        ' returned.
-        Dim retVal1 As ListSecureMethodsResponse = CType(Me,ReportingService2005Soap).ListSecureMethods(inValue)
+        Dim retVal As ListSecureMethodsResponse = CType(Me,ReportingService2005Soap).ListSecureMethods(inValue)
         ' The array is handed on exactly as the response carries it, with no check. Callers
         ' have to treat Nothing and an empty array as possible results.
-        ListSecureMethodsResult = retVal1.ListSecureMethodsResult
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        ListSecureMethodsResult = retVal.ListSecureMethodsResult
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -113,11 +109,9 @@ Public Class ReportingService2005SoapClient
     ''' </summary>
     Public Function CreateBatch(<Out()> ByRef BatchID As String) As ServerInfoHeader
         Dim inValue As CreateBatchRequest = New CreateBatchRequest
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CreateBatchResponse = CType(Me,ReportingService2005Soap).CreateBatch(inValue)
-        BatchID = retVal1.BatchID
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CreateBatchResponse = CType(Me,ReportingService2005Soap).CreateBatch(inValue)
+        BatchID = retVal.BatchID
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -164,11 +158,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetSystemProperties(ByVal Properties() As [Property], <Out()> ByRef Values() As [Property]) As ServerInfoHeader
         Dim inValue As GetSystemPropertiesRequest = New GetSystemPropertiesRequest
         inValue.Properties = Properties
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetSystemPropertiesResponse = CType(Me,ReportingService2005Soap).GetSystemProperties(inValue)
-        Values = retVal1.Values
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetSystemPropertiesResponse = CType(Me,ReportingService2005Soap).GetSystemProperties(inValue)
+        Values = retVal.Values
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -233,11 +225,9 @@ Public Class ReportingService2005SoapClient
         Dim inValue As ListChildrenRequest = New ListChildrenRequest
         inValue.Item = Item
         inValue.Recursive = Recursive
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListChildrenResponse = CType(Me,ReportingService2005Soap).ListChildren(inValue)
-        CatalogItems = retVal1.CatalogItems
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListChildrenResponse = CType(Me,ReportingService2005Soap).ListChildren(inValue)
+        CatalogItems = retVal.CatalogItems
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -251,11 +241,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListDependentItems(ByVal Item As String, <Out()> ByRef CatalogItems() As CatalogItem) As ServerInfoHeader
         Dim inValue As ListDependentItemsRequest = New ListDependentItemsRequest
         inValue.Item = Item
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListDependentItemsResponse = CType(Me,ReportingService2005Soap).ListDependentItems(inValue)
-        CatalogItems = retVal1.CatalogItems
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListDependentItemsResponse = CType(Me,ReportingService2005Soap).ListDependentItems(inValue)
+        CatalogItems = retVal.CatalogItems
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -273,11 +261,9 @@ Public Class ReportingService2005SoapClient
         inValue.ItemNamespaceHeader = ItemNamespaceHeader
         inValue.Item = Item
         inValue.Properties = Properties
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetPropertiesResponse = CType(Me,ReportingService2005Soap).GetProperties(inValue)
-        Values = retVal1.Values
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetPropertiesResponse = CType(Me,ReportingService2005Soap).GetProperties(inValue)
+        Values = retVal.Values
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -309,11 +295,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetItemType(ByVal Item As String, <Out()> ByRef Type As ItemTypeEnum) As ServerInfoHeader
         Dim inValue As GetItemTypeRequest = New GetItemTypeRequest
         inValue.Item = Item
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetItemTypeResponse = CType(Me,ReportingService2005Soap).GetItemType(inValue)
-        Type = retVal1.Type
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetItemTypeResponse = CType(Me,ReportingService2005Soap).GetItemType(inValue)
+        Type = retVal.Type
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -352,11 +336,9 @@ Public Class ReportingService2005SoapClient
         inValue.Overwrite = Overwrite
         inValue.Definition = Definition
         inValue.Properties = Properties
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CreateReportResponse = CType(Me,ReportingService2005Soap).CreateReport(inValue)
-        Warnings = retVal1.Warnings
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CreateReportResponse = CType(Me,ReportingService2005Soap).CreateReport(inValue)
+        Warnings = retVal.Warnings
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -373,11 +355,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetReportDefinition(ByVal Report As String, <Out()> ByRef Definition() As Byte) As ServerInfoHeader
         Dim inValue As GetReportDefinitionRequest = New GetReportDefinitionRequest
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetReportDefinitionResponse = CType(Me,ReportingService2005Soap).GetReportDefinition(inValue)
-        Definition = retVal1.Definition
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetReportDefinitionResponse = CType(Me,ReportingService2005Soap).GetReportDefinition(inValue)
+        Definition = retVal.Definition
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -386,8 +366,7 @@ Public Class ReportingService2005SoapClient
     End Function
     
     ''' <summary>
-    ''' Warnings is read straight from the response object. The effect is the same as the
-    ''' overloads that first store it in a local.
+    ''' Warnings is read straight from the response object.
     ''' </summary>
     Public Function SetReportDefinition(ByVal BatchHeader As BatchHeader, ByVal Report As String, ByVal Definition() As Byte, <Out()> ByRef Warnings() As Warning) As ServerInfoHeader
         Dim inValue As SetReportDefinitionRequest = New SetReportDefinitionRequest
@@ -452,12 +431,10 @@ Public Class ReportingService2005SoapClient
     Public Function GetResourceContents(ByVal Resource As String, <Out()> ByRef Contents() As Byte, <Out()> ByRef MimeType As String) As ServerInfoHeader
         Dim inValue As GetResourceContentsRequest = New GetResourceContentsRequest
         inValue.Resource = Resource
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetResourceContentsResponse = CType(Me,ReportingService2005Soap).GetResourceContents(inValue)
-        Contents = retVal1.Contents
-        MimeType = retVal1.MimeType
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetResourceContentsResponse = CType(Me,ReportingService2005Soap).GetResourceContents(inValue)
+        Contents = retVal.Contents
+        MimeType = retVal.MimeType
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -476,11 +453,9 @@ Public Class ReportingService2005SoapClient
         inValue.ForRendering = ForRendering
         inValue.Values = Values
         inValue.Credentials = Credentials
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetReportParametersResponse = CType(Me,ReportingService2005Soap).GetReportParameters(inValue)
-        Parameters = retVal1.Parameters
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetReportParametersResponse = CType(Me,ReportingService2005Soap).GetReportParameters(inValue)
+        Parameters = retVal.Parameters
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -530,11 +505,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetReportLink(ByVal Report As String, <Out()> ByRef Link As String) As ServerInfoHeader
         Dim inValue As GetReportLinkRequest = New GetReportLinkRequest
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetReportLinkResponse = CType(Me,ReportingService2005Soap).GetReportLink(inValue)
-        Link = retVal1.Link
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetReportLinkResponse = CType(Me,ReportingService2005Soap).GetReportLink(inValue)
+        Link = retVal.Link
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -567,12 +540,10 @@ Public Class ReportingService2005SoapClient
         Dim inValue As GetRenderResourceRequest = New GetRenderResourceRequest
         inValue.Format = Format
         inValue.DeviceInfo = DeviceInfo
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetRenderResourceResponse = CType(Me,ReportingService2005Soap).GetRenderResource(inValue)
-        Result = retVal1.Result
-        MimeType = retVal1.MimeType
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetRenderResourceResponse = CType(Me,ReportingService2005Soap).GetRenderResource(inValue)
+        Result = retVal.Result
+        MimeType = retVal.MimeType
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -605,12 +576,10 @@ Public Class ReportingService2005SoapClient
     Public Function GetExecutionOptions(ByVal Report As String, <Out()> ByRef ExecutionSetting As ExecutionSettingEnum, <Out()> ByRef Item As ScheduleDefinitionOrReference) As ServerInfoHeader
         Dim inValue As GetExecutionOptionsRequest = New GetExecutionOptionsRequest
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetExecutionOptionsResponse = CType(Me,ReportingService2005Soap).GetExecutionOptions(inValue)
-        ExecutionSetting = retVal1.ExecutionSetting
-        Item = retVal1.Item
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetExecutionOptionsResponse = CType(Me,ReportingService2005Soap).GetExecutionOptions(inValue)
+        ExecutionSetting = retVal.ExecutionSetting
+        Item = retVal.Item
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -644,12 +613,10 @@ Public Class ReportingService2005SoapClient
     Public Function GetCacheOptions(ByVal Report As String, <Out()> ByRef CacheReport As Boolean, <Out()> ByRef Item As ExpirationDefinition) As ServerInfoHeader
         Dim inValue As GetCacheOptionsRequest = New GetCacheOptionsRequest
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetCacheOptionsResponse = CType(Me,ReportingService2005Soap).GetCacheOptions(inValue)
-        CacheReport = retVal1.CacheReport
-        Item = retVal1.Item
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetCacheOptionsResponse = CType(Me,ReportingService2005Soap).GetCacheOptions(inValue)
+        CacheReport = retVal.CacheReport
+        Item = retVal.Item
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -691,11 +658,9 @@ Public Class ReportingService2005SoapClient
     
     Public Function ListJobs(<Out()> ByRef Jobs() As Job) As ServerInfoHeader
         Dim inValue As ListJobsRequest = New ListJobsRequest
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListJobsResponse = CType(Me,ReportingService2005Soap).ListJobs(inValue)
-        Jobs = retVal1.Jobs
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListJobsResponse = CType(Me,ReportingService2005Soap).ListJobs(inValue)
+        Jobs = retVal.Jobs
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -711,11 +676,9 @@ Public Class ReportingService2005SoapClient
     Public Function CancelJob(ByVal JobID As String, <Out()> ByRef CancelJobResult As Boolean) As ServerInfoHeader
         Dim inValue As CancelJobRequest = New CancelJobRequest
         inValue.JobID = JobID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CancelJobResponse = CType(Me,ReportingService2005Soap).CancelJob(inValue)
-        CancelJobResult = retVal1.CancelJobResult
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CancelJobResponse = CType(Me,ReportingService2005Soap).CancelJob(inValue)
+        CancelJobResult = retVal.CancelJobResult
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -750,11 +713,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetDataSourceContents(ByVal DataSource As String, <Out()> ByRef Definition As DataSourceDefinition) As ServerInfoHeader
         Dim inValue As GetDataSourceContentsRequest = New GetDataSourceContentsRequest
         inValue.DataSource = DataSource
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetDataSourceContentsResponse = CType(Me,ReportingService2005Soap).GetDataSourceContents(inValue)
-        Definition = retVal1.Definition
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetDataSourceContentsResponse = CType(Me,ReportingService2005Soap).GetDataSourceContents(inValue)
+        Definition = retVal.Definition
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -829,11 +790,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetItemDataSources(ByVal Item As String, <Out()> ByRef DataSources() As DataSource) As ServerInfoHeader
         Dim inValue As GetItemDataSourcesRequest = New GetItemDataSourcesRequest
         inValue.Item = Item
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetItemDataSourcesResponse = CType(Me,ReportingService2005Soap).GetItemDataSources(inValue)
-        DataSources = retVal1.DataSources
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetItemDataSourcesResponse = CType(Me,ReportingService2005Soap).GetItemDataSources(inValue)
+        DataSources = retVal.DataSources
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -847,11 +806,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetItemDataSourcePrompts(ByVal Item As String, <Out()> ByRef DataSourcePrompts() As DataSourcePrompt) As ServerInfoHeader
         Dim inValue As GetItemDataSourcePromptsRequest = New GetItemDataSourcePromptsRequest
         inValue.Item = Item
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetItemDataSourcePromptsResponse = CType(Me,ReportingService2005Soap).GetItemDataSourcePrompts(inValue)
-        DataSourcePrompts = retVal1.DataSourcePrompts
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetItemDataSourcePromptsResponse = CType(Me,ReportingService2005Soap).GetItemDataSourcePrompts(inValue)
+        DataSourcePrompts = retVal.DataSourcePrompts
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -867,12 +824,10 @@ Public Class ReportingService2005SoapClient
         Dim inValue As CreateReportHistorySnapshotRequest = New CreateReportHistorySnapshotRequest
         inValue.BatchHeader = BatchHeader
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CreateReportHistorySnapshotResponse = CType(Me,ReportingService2005Soap).CreateReportHistorySnapshot(inValue)
-        HistoryID = retVal1.HistoryID
-        Warnings = retVal1.Warnings
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CreateReportHistorySnapshotResponse = CType(Me,ReportingService2005Soap).CreateReportHistorySnapshot(inValue)
+        HistoryID = retVal.HistoryID
+        Warnings = retVal.Warnings
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -906,13 +861,11 @@ Public Class ReportingService2005SoapClient
     Public Function GetReportHistoryOptions(ByVal Report As String, <Out()> ByRef EnableManualSnapshotCreation As Boolean, <Out()> ByRef KeepExecutionSnapshots As Boolean, <Out()> ByRef Item As ScheduleDefinitionOrReference) As ServerInfoHeader
         Dim inValue As GetReportHistoryOptionsRequest = New GetReportHistoryOptionsRequest
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetReportHistoryOptionsResponse = CType(Me,ReportingService2005Soap).GetReportHistoryOptions(inValue)
-        EnableManualSnapshotCreation = retVal1.EnableManualSnapshotCreation
-        KeepExecutionSnapshots = retVal1.KeepExecutionSnapshots
-        Item = retVal1.Item
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetReportHistoryOptionsResponse = CType(Me,ReportingService2005Soap).GetReportHistoryOptions(inValue)
+        EnableManualSnapshotCreation = retVal.EnableManualSnapshotCreation
+        KeepExecutionSnapshots = retVal.KeepExecutionSnapshots
+        Item = retVal.Item
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -947,13 +900,11 @@ Public Class ReportingService2005SoapClient
     Public Function GetReportHistoryLimit(ByVal Report As String, <Out()> ByRef HistoryLimit As Integer, <Out()> ByRef IsSystem As Boolean, <Out()> ByRef SystemLimit As Integer) As ServerInfoHeader
         Dim inValue As GetReportHistoryLimitRequest = New GetReportHistoryLimitRequest
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetReportHistoryLimitResponse = CType(Me,ReportingService2005Soap).GetReportHistoryLimit(inValue)
-        HistoryLimit = retVal1.HistoryLimit
-        IsSystem = retVal1.IsSystem
-        SystemLimit = retVal1.SystemLimit
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetReportHistoryLimitResponse = CType(Me,ReportingService2005Soap).GetReportHistoryLimit(inValue)
+        HistoryLimit = retVal.HistoryLimit
+        IsSystem = retVal.IsSystem
+        SystemLimit = retVal.SystemLimit
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -967,11 +918,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListReportHistory(ByVal Report As String, <Out()> ByRef ReportHistory() As ReportHistorySnapshot) As ServerInfoHeader
         Dim inValue As ListReportHistoryRequest = New ListReportHistoryRequest
         inValue.Report = Report
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListReportHistoryResponse = CType(Me,ReportingService2005Soap).ListReportHistory(inValue)
-        ReportHistory = retVal1.ReportHistory
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListReportHistoryResponse = CType(Me,ReportingService2005Soap).ListReportHistory(inValue)
+        ReportHistory = retVal.ReportHistory
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1005,11 +954,9 @@ Public Class ReportingService2005SoapClient
         inValue.Folder = Folder
         inValue.BooleanOperator = BooleanOperator
         inValue.Conditions = Conditions
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As FindItemsResponse = CType(Me,ReportingService2005Soap).FindItems(inValue)
-        Items = retVal1.Items
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As FindItemsResponse = CType(Me,ReportingService2005Soap).FindItems(inValue)
+        Items = retVal.Items
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1026,11 +973,9 @@ Public Class ReportingService2005SoapClient
         inValue.BatchHeader = BatchHeader
         inValue.Name = Name
         inValue.ScheduleDefinition = ScheduleDefinition
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CreateScheduleResponse = CType(Me,ReportingService2005Soap).CreateSchedule(inValue)
-        ScheduleID = retVal1.ScheduleID
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CreateScheduleResponse = CType(Me,ReportingService2005Soap).CreateSchedule(inValue)
+        ScheduleID = retVal.ScheduleID
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1079,11 +1024,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetScheduleProperties(ByVal ScheduleID As String, <Out()> ByRef Schedule As Schedule) As ServerInfoHeader
         Dim inValue As GetSchedulePropertiesRequest = New GetSchedulePropertiesRequest
         inValue.ScheduleID = ScheduleID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetSchedulePropertiesResponse = CType(Me,ReportingService2005Soap).GetScheduleProperties(inValue)
-        Schedule = retVal1.Schedule
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetSchedulePropertiesResponse = CType(Me,ReportingService2005Soap).GetScheduleProperties(inValue)
+        Schedule = retVal.Schedule
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1097,11 +1040,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListScheduledReports(ByVal ScheduleID As String, <Out()> ByRef Reports() As CatalogItem) As ServerInfoHeader
         Dim inValue As ListScheduledReportsRequest = New ListScheduledReportsRequest
         inValue.ScheduleID = ScheduleID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListScheduledReportsResponse = CType(Me,ReportingService2005Soap).ListScheduledReports(inValue)
-        Reports = retVal1.Reports
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListScheduledReportsResponse = CType(Me,ReportingService2005Soap).ListScheduledReports(inValue)
+        Reports = retVal.Reports
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1111,11 +1052,9 @@ Public Class ReportingService2005SoapClient
     
     Public Function ListSchedules(<Out()> ByRef Schedules() As Schedule) As ServerInfoHeader
         Dim inValue As ListSchedulesRequest = New ListSchedulesRequest
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListSchedulesResponse = CType(Me,ReportingService2005Soap).ListSchedules(inValue)
-        Schedules = retVal1.Schedules
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListSchedulesResponse = CType(Me,ReportingService2005Soap).ListSchedules(inValue)
+        Schedules = retVal.Schedules
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1168,11 +1107,9 @@ Public Class ReportingService2005SoapClient
         inValue.EventType = EventType
         inValue.MatchData = MatchData
         inValue.Parameters = Parameters
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CreateSubscriptionResponse = CType(Me,ReportingService2005Soap).CreateSubscription(inValue)
-        SubscriptionID = retVal1.SubscriptionID
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CreateSubscriptionResponse = CType(Me,ReportingService2005Soap).CreateSubscription(inValue)
+        SubscriptionID = retVal.SubscriptionID
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1194,11 +1131,9 @@ Public Class ReportingService2005SoapClient
         inValue.EventType = EventType
         inValue.MatchData = MatchData
         inValue.Parameters = Parameters
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CreateDataDrivenSubscriptionResponse = CType(Me,ReportingService2005Soap).CreateDataDrivenSubscription(inValue)
-        SubscriptionID = retVal1.SubscriptionID
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CreateDataDrivenSubscriptionResponse = CType(Me,ReportingService2005Soap).CreateDataDrivenSubscription(inValue)
+        SubscriptionID = retVal.SubscriptionID
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1260,18 +1195,16 @@ Public Class ReportingService2005SoapClient
     Public Function GetSubscriptionProperties(ByVal SubscriptionID As String, <Out()> ByRef Owner As String, <Out()> ByRef ExtensionSettings As ExtensionSettings, <Out()> ByRef Description As String, <Out()> ByRef Active As ActiveState, <Out()> ByRef Status As String, <Out()> ByRef EventType As String, <Out()> ByRef MatchData As String, <Out()> ByRef Parameters() As ParameterValue) As ServerInfoHeader
         Dim inValue As GetSubscriptionPropertiesRequest = New GetSubscriptionPropertiesRequest
         inValue.SubscriptionID = SubscriptionID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetSubscriptionPropertiesResponse = CType(Me,ReportingService2005Soap).GetSubscriptionProperties(inValue)
-        Owner = retVal1.Owner
-        ExtensionSettings = retVal1.ExtensionSettings
-        Description = retVal1.Description
-        Active = retVal1.Active
-        Status = retVal1.Status
-        EventType = retVal1.EventType
-        MatchData = retVal1.MatchData
-        Parameters = retVal1.Parameters
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetSubscriptionPropertiesResponse = CType(Me,ReportingService2005Soap).GetSubscriptionProperties(inValue)
+        Owner = retVal.Owner
+        ExtensionSettings = retVal.ExtensionSettings
+        Description = retVal.Description
+        Active = retVal.Active
+        Status = retVal.Status
+        EventType = retVal.EventType
+        MatchData = retVal.MatchData
+        Parameters = retVal.Parameters
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1287,19 +1220,17 @@ Public Class ReportingService2005SoapClient
     Public Function GetDataDrivenSubscriptionProperties(ByVal DataDrivenSubscriptionID As String, <Out()> ByRef Owner As String, <Out()> ByRef ExtensionSettings As ExtensionSettings, <Out()> ByRef DataRetrievalPlan As DataRetrievalPlan, <Out()> ByRef Description As String, <Out()> ByRef Active As ActiveState, <Out()> ByRef Status As String, <Out()> ByRef EventType As String, <Out()> ByRef MatchData As String, <Out()> ByRef Parameters() As ParameterValueOrFieldReference) As ServerInfoHeader
         Dim inValue As GetDataDrivenSubscriptionPropertiesRequest = New GetDataDrivenSubscriptionPropertiesRequest
         inValue.DataDrivenSubscriptionID = DataDrivenSubscriptionID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetDataDrivenSubscriptionPropertiesResponse = CType(Me,ReportingService2005Soap).GetDataDrivenSubscriptionProperties(inValue)
-        Owner = retVal1.Owner
-        ExtensionSettings = retVal1.ExtensionSettings
-        DataRetrievalPlan = retVal1.DataRetrievalPlan
-        Description = retVal1.Description
-        Active = retVal1.Active
-        Status = retVal1.Status
-        EventType = retVal1.EventType
-        MatchData = retVal1.MatchData
-        Parameters = retVal1.Parameters
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetDataDrivenSubscriptionPropertiesResponse = CType(Me,ReportingService2005Soap).GetDataDrivenSubscriptionProperties(inValue)
+        Owner = retVal.Owner
+        ExtensionSettings = retVal.ExtensionSettings
+        DataRetrievalPlan = retVal.DataRetrievalPlan
+        Description = retVal.Description
+        Active = retVal.Active
+        Status = retVal.Status
+        EventType = retVal.EventType
+        MatchData = retVal.MatchData
+        Parameters = retVal.Parameters
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1333,13 +1264,11 @@ Public Class ReportingService2005SoapClient
         inValue.BatchHeader = BatchHeader
         inValue.DataSource = DataSource
         inValue.DataSet = DataSet
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As PrepareQueryResponse = CType(Me,ReportingService2005Soap).PrepareQuery(inValue)
-        DataSettings = retVal1.DataSettings
-        Changed = retVal1.Changed
-        ParameterNames = retVal1.ParameterNames
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As PrepareQueryResponse = CType(Me,ReportingService2005Soap).PrepareQuery(inValue)
+        DataSettings = retVal.DataSettings
+        Changed = retVal.Changed
+        ParameterNames = retVal.ParameterNames
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1353,11 +1282,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetExtensionSettings(ByVal Extension As String, <Out()> ByRef ExtensionParameters() As ExtensionParameter) As ServerInfoHeader
         Dim inValue As GetExtensionSettingsRequest = New GetExtensionSettingsRequest
         inValue.Extension = Extension
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetExtensionSettingsResponse = CType(Me,ReportingService2005Soap).GetExtensionSettings(inValue)
-        ExtensionParameters = retVal1.ExtensionParameters
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetExtensionSettingsResponse = CType(Me,ReportingService2005Soap).GetExtensionSettings(inValue)
+        ExtensionParameters = retVal.ExtensionParameters
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1390,11 +1317,9 @@ Public Class ReportingService2005SoapClient
         Dim inValue As ListSubscriptionsRequest = New ListSubscriptionsRequest
         inValue.Report = Report
         inValue.Owner = Owner
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListSubscriptionsResponse = CType(Me,ReportingService2005Soap).ListSubscriptions(inValue)
-        SubscriptionItems = retVal1.SubscriptionItems
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListSubscriptionsResponse = CType(Me,ReportingService2005Soap).ListSubscriptions(inValue)
+        SubscriptionItems = retVal.SubscriptionItems
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1408,11 +1333,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListSubscriptionsUsingDataSource(ByVal DataSource As String, <Out()> ByRef SubscriptionItems() As Subscription) As ServerInfoHeader
         Dim inValue As ListSubscriptionsUsingDataSourceRequest = New ListSubscriptionsUsingDataSourceRequest
         inValue.DataSource = DataSource
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListSubscriptionsUsingDataSourceResponse = CType(Me,ReportingService2005Soap).ListSubscriptionsUsingDataSource(inValue)
-        SubscriptionItems = retVal1.SubscriptionItems
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListSubscriptionsUsingDataSourceResponse = CType(Me,ReportingService2005Soap).ListSubscriptionsUsingDataSource(inValue)
+        SubscriptionItems = retVal.SubscriptionItems
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1426,11 +1349,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListExtensions(ByVal ExtensionType As ExtensionTypeEnum, <Out()> ByRef Extensions() As Extension) As ServerInfoHeader
         Dim inValue As ListExtensionsRequest = New ListExtensionsRequest
         inValue.ExtensionType = ExtensionType
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListExtensionsResponse = CType(Me,ReportingService2005Soap).ListExtensions(inValue)
-        Extensions = retVal1.Extensions
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListExtensionsResponse = CType(Me,ReportingService2005Soap).ListExtensions(inValue)
+        Extensions = retVal.Extensions
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1440,11 +1361,9 @@ Public Class ReportingService2005SoapClient
     
     Public Function ListEvents(<Out()> ByRef Events() As [Event]) As ServerInfoHeader
         Dim inValue As ListEventsRequest = New ListEventsRequest
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListEventsResponse = CType(Me,ReportingService2005Soap).ListEvents(inValue)
-        Events = retVal1.Events
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListEventsResponse = CType(Me,ReportingService2005Soap).ListEvents(inValue)
+        Events = retVal.Events
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1475,11 +1394,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListTasks(ByVal SecurityScope As SecurityScopeEnum, <Out()> ByRef Tasks() As Task) As ServerInfoHeader
         Dim inValue As ListTasksRequest = New ListTasksRequest
         inValue.SecurityScope = SecurityScope
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListTasksResponse = CType(Me,ReportingService2005Soap).ListTasks(inValue)
-        Tasks = retVal1.Tasks
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListTasksResponse = CType(Me,ReportingService2005Soap).ListTasks(inValue)
+        Tasks = retVal.Tasks
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1493,11 +1410,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListRoles(ByVal SecurityScope As SecurityScopeEnum, <Out()> ByRef Roles() As Role) As ServerInfoHeader
         Dim inValue As ListRolesRequest = New ListRolesRequest
         inValue.SecurityScope = SecurityScope
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListRolesResponse = CType(Me,ReportingService2005Soap).ListRoles(inValue)
-        Roles = retVal1.Roles
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListRolesResponse = CType(Me,ReportingService2005Soap).ListRoles(inValue)
+        Roles = retVal.Roles
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1546,12 +1461,10 @@ Public Class ReportingService2005SoapClient
     Public Function GetRoleProperties(ByVal Name As String, <Out()> ByRef Tasks() As Task, <Out()> ByRef Description As String) As ServerInfoHeader
         Dim inValue As GetRolePropertiesRequest = New GetRolePropertiesRequest
         inValue.Name = Name
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetRolePropertiesResponse = CType(Me,ReportingService2005Soap).GetRoleProperties(inValue)
-        Tasks = retVal1.Tasks
-        Description = retVal1.Description
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetRolePropertiesResponse = CType(Me,ReportingService2005Soap).GetRoleProperties(inValue)
+        Tasks = retVal.Tasks
+        Description = retVal.Description
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1579,11 +1492,9 @@ Public Class ReportingService2005SoapClient
     
     Public Function GetSystemPolicies(<Out()> ByRef Policies() As Policy) As ServerInfoHeader
         Dim inValue As GetSystemPoliciesRequest = New GetSystemPoliciesRequest
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetSystemPoliciesResponse = CType(Me,ReportingService2005Soap).GetSystemPolicies(inValue)
-        Policies = retVal1.Policies
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetSystemPoliciesResponse = CType(Me,ReportingService2005Soap).GetSystemPolicies(inValue)
+        Policies = retVal.Policies
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1614,12 +1525,10 @@ Public Class ReportingService2005SoapClient
     Public Function GetPolicies(ByVal Item As String, <Out()> ByRef Policies() As Policy, <Out()> ByRef InheritParent As Boolean) As ServerInfoHeader
         Dim inValue As GetPoliciesRequest = New GetPoliciesRequest
         inValue.Item = Item
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetPoliciesResponse = CType(Me,ReportingService2005Soap).GetPolicies(inValue)
-        Policies = retVal1.Policies
-        InheritParent = retVal1.InheritParent
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetPoliciesResponse = CType(Me,ReportingService2005Soap).GetPolicies(inValue)
+        Policies = retVal.Policies
+        InheritParent = retVal.InheritParent
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1662,11 +1571,9 @@ Public Class ReportingService2005SoapClient
     
     Public Function GetSystemPermissions(<Out()> ByRef Permissions() As String) As ServerInfoHeader
         Dim inValue As GetSystemPermissionsRequest = New GetSystemPermissionsRequest
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetSystemPermissionsResponse = CType(Me,ReportingService2005Soap).GetSystemPermissions(inValue)
-        Permissions = retVal1.Permissions
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetSystemPermissionsResponse = CType(Me,ReportingService2005Soap).GetSystemPermissions(inValue)
+        Permissions = retVal.Permissions
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1680,11 +1587,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetPermissions(ByVal Item As String, <Out()> ByRef Permissions() As String) As ServerInfoHeader
         Dim inValue As GetPermissionsRequest = New GetPermissionsRequest
         inValue.Item = Item
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetPermissionsResponse = CType(Me,ReportingService2005Soap).GetPermissions(inValue)
-        Permissions = retVal1.Permissions
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetPermissionsResponse = CType(Me,ReportingService2005Soap).GetPermissions(inValue)
+        Permissions = retVal.Permissions
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1736,11 +1641,9 @@ Public Class ReportingService2005SoapClient
         inValue.Parent = Parent
         inValue.Definition = Definition
         inValue.Properties = Properties
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As CreateModelResponse = CType(Me,ReportingService2005Soap).CreateModel(inValue)
-        Warnings = retVal1.Warnings
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As CreateModelResponse = CType(Me,ReportingService2005Soap).CreateModel(inValue)
+        Warnings = retVal.Warnings
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1755,11 +1658,9 @@ Public Class ReportingService2005SoapClient
     Public Function GetModelDefinition(ByVal Model As String, <Out()> ByRef Definition() As Byte) As ServerInfoHeader
         Dim inValue As GetModelDefinitionRequest = New GetModelDefinitionRequest
         inValue.Model = Model
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetModelDefinitionResponse = CType(Me,ReportingService2005Soap).GetModelDefinition(inValue)
-        Definition = retVal1.Definition
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetModelDefinitionResponse = CType(Me,ReportingService2005Soap).GetModelDefinition(inValue)
+        Definition = retVal.Definition
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1792,11 +1693,9 @@ Public Class ReportingService2005SoapClient
     Public Function ListModelPerspectives(ByVal Model As String, <Out()> ByRef ModelCatalogItems() As ModelCatalogItem) As ServerInfoHeader
         Dim inValue As ListModelPerspectivesRequest = New ListModelPerspectivesRequest
         inValue.Model = Model
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListModelPerspectivesResponse = CType(Me,ReportingService2005Soap).ListModelPerspectives(inValue)
-        ModelCatalogItems = retVal1.ModelCatalogItems
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListModelPerspectivesResponse = CType(Me,ReportingService2005Soap).ListModelPerspectives(inValue)
+        ModelCatalogItems = retVal.ModelCatalogItems
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1812,11 +1711,9 @@ Public Class ReportingService2005SoapClient
         Dim inValue As GetUserModelRequest = New GetUserModelRequest
         inValue.Model = Model
         inValue.Perspective = Perspective
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetUserModelResponse = CType(Me,ReportingService2005Soap).GetUserModel(inValue)
-        Definition = retVal1.Definition
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetUserModelResponse = CType(Me,ReportingService2005Soap).GetUserModel(inValue)
+        Definition = retVal.Definition
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1833,11 +1730,9 @@ Public Class ReportingService2005SoapClient
         inValue.Model = Model
         inValue.ModelItemID = ModelItemID
         inValue.Recursive = Recursive
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListModelItemChildrenResponse = CType(Me,ReportingService2005Soap).ListModelItemChildren(inValue)
-        ModelItems = retVal1.ModelItems
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListModelItemChildrenResponse = CType(Me,ReportingService2005Soap).ListModelItemChildren(inValue)
+        ModelItems = retVal.ModelItems
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1852,11 +1747,9 @@ Public Class ReportingService2005SoapClient
         Dim inValue As GetModelItemPermissionsRequest = New GetModelItemPermissionsRequest
         inValue.Model = Model
         inValue.ModelItemID = ModelItemID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetModelItemPermissionsResponse = CType(Me,ReportingService2005Soap).GetModelItemPermissions(inValue)
-        Permissions = retVal1.Permissions
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetModelItemPermissionsResponse = CType(Me,ReportingService2005Soap).GetModelItemPermissions(inValue)
+        Permissions = retVal.Permissions
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1871,12 +1764,10 @@ Public Class ReportingService2005SoapClient
         Dim inValue As GetModelItemPoliciesRequest = New GetModelItemPoliciesRequest
         inValue.Model = Model
         inValue.ModelItemID = ModelItemID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GetModelItemPoliciesResponse = CType(Me,ReportingService2005Soap).GetModelItemPolicies(inValue)
-        Policies = retVal1.Policies
-        InheritParent = retVal1.InheritParent
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GetModelItemPoliciesResponse = CType(Me,ReportingService2005Soap).GetModelItemPolicies(inValue)
+        Policies = retVal.Policies
+        InheritParent = retVal.InheritParent
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1960,11 +1851,9 @@ Public Class ReportingService2005SoapClient
         Dim inValue As ListModelDrillthroughReportsRequest = New ListModelDrillthroughReportsRequest
         inValue.Model = Model
         inValue.ModelItemID = ModelItemID
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As ListModelDrillthroughReportsResponse = CType(Me,ReportingService2005Soap).ListModelDrillthroughReports(inValue)
-        Reports = retVal1.Reports
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As ListModelDrillthroughReportsResponse = CType(Me,ReportingService2005Soap).ListModelDrillthroughReports(inValue)
+        Reports = retVal.Reports
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -1983,11 +1872,9 @@ Public Class ReportingService2005SoapClient
         inValue.Model = Model
         inValue.Parent = Parent
         inValue.Properties = Properties
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As GenerateModelResponse = CType(Me,ReportingService2005Soap).GenerateModel(inValue)
-        Warnings = retVal1.Warnings
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As GenerateModelResponse = CType(Me,ReportingService2005Soap).GenerateModel(inValue)
+        Warnings = retVal.Warnings
+        Return retVal.ServerInfoHeader
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -2002,10 +1889,8 @@ Public Class ReportingService2005SoapClient
         Dim inValue As RegenerateModelRequest = New RegenerateModelRequest
         inValue.BatchHeader = BatchHeader
         inValue.Model = Model
-        Dim retVal As ServerInfoHeader
-        Dim retVal1 As RegenerateModelResponse = CType(Me,ReportingService2005Soap).RegenerateModel(inValue)
-        Warnings = retVal1.Warnings
-        retVal = retVal1.ServerInfoHeader
-        Return retVal
+        Dim retVal As RegenerateModelResponse = CType(Me,ReportingService2005Soap).RegenerateModel(inValue)
+        Warnings = retVal.Warnings
+        Return retVal.ServerInfoHeader
     End Function
 End Class
